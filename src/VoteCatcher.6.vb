@@ -1,0 +1,7 @@
+Partial Public Class VoteCatcher
+    Inherits System.Windows.Forms.Form
+
+#Region "Globals"
+#End Region
+
+End Class
