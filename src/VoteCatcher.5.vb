@@ -185,7 +185,7 @@ Partial Public Class VoteCatcher
         End If
     End Function
 
-    Private Sub Log(ByVal Message As String, ByVal isError As Boolean)
+    Private Sub Log(ByVal Message As String, Optional ByVal isError As Boolean = False)
         If (isError) Then
             ' The colour is set before appending so that it applies to the new text.
             Logger.SelectionColor = Color.Red
