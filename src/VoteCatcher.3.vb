@@ -32,6 +32,7 @@ Partial Public Class VoteCatcher
         DEBUG = INI.GetString("VoteSystem", "Debug", "False")
         SectionList = INI.GetString("VoteSystem", "SectionList", "itopz")
         ServerType = INI.GetString("VoteSystem", "ServerType", "VANGANTH")
+        TrackerUrl = INI.GetString("VoteSystem", "TrackerUrl", "https://votes.tracker.example/")
         ' The server type label and the debug checkbox are set before the enabled check, so they
         ' are already filled if the program then ends.
         server_type.Text = "Server Type: " & ServerType

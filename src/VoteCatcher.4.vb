@@ -13,7 +13,7 @@ Partial Public Class VoteCatcher
             ' Starts at "0", so a failed fetch still writes 0 to the settings file and still ticks
             ' the save box.
             Dim Value As String = "0"
-            If Fetch("https://votes.tracker.example/?check=hopzone&api_key=" + HopzoneApiKey) = True Then
+            If Fetch(TrackerUrl + "?check=hopzone&api_key=" + HopzoneApiKey) = True Then
                 HopzoneCheckbox.Checked = True
                 ' Data is read only after Fetch returned True. The count is the text between the
                 ' first and second colon, with every "}" removed. A reply of "{x:1234}" gives
@@ -54,7 +54,7 @@ Partial Public Class VoteCatcher
         Try
             Log("iTopZ Checking.")
             Dim Value As String = "0"
-            If Fetch("https://votes.tracker.example/?check=itopz&api_key=" + ItopzApiKey + "&server_id=" + ItopzServerId) = True Then
+            If Fetch(TrackerUrl + "?check=itopz&api_key=" + ItopzApiKey + "&server_id=" + ItopzServerId) = True Then
                 itopzCheckbox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
@@ -82,7 +82,7 @@ Partial Public Class VoteCatcher
         Try
             Log("L2JBrasil Checking.")
             Dim Value As String = "0"
-            If Fetch("https://votes.tracker.example/?check=l2jbrasil&api_key=" + L2JBrasilApiKey) = True Then
+            If Fetch(TrackerUrl + "?check=l2jbrasil&api_key=" + L2JBrasilApiKey) = True Then
                 l2jbrasilCheckbox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
@@ -115,7 +115,7 @@ Partial Public Class VoteCatcher
             ' The URL is escaped before being placed in the query so its own "&", "=" or spaces
             ' cannot split the parameters. For example, "a b&c" becomes "a%20b%26c".
             Dim UrlEncodedString As String = Uri.EscapeDataString(L2NetworkServerUrl)
-            Dim L2NetworkCheckUrl = "https://votes.tracker.example/?check=l2network&api_key=" + UrlEncodedString.ToString
+            Dim L2NetworkCheckUrl = TrackerUrl + "?check=l2network&api_key=" + UrlEncodedString.ToString
             If Fetch(L2NetworkCheckUrl) = True Then
                 L2NetworkCheckbox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
@@ -143,7 +143,7 @@ Partial Public Class VoteCatcher
         Try
             Log("L2TopGameServer Checking.")
             Dim Value As String = "0"
-            If Fetch("https://votes.tracker.example/?check=l2topgameserver&api_key=" + L2TopGameServerApiKey) = True Then
+            If Fetch(TrackerUrl + "?check=l2topgameserver&api_key=" + L2TopGameServerApiKey) = True Then
                 L2TopGameServerCheckbox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
@@ -171,7 +171,7 @@ Partial Public Class VoteCatcher
         Try
             Log("L2JTop Checking.")
             Dim Value As String = "0"
-            If Fetch("https://votes.tracker.example/?check=l2jtop&api_key=" + L2JTopApiKey) = True Then
+            If Fetch(TrackerUrl + "?check=l2jtop&api_key=" + L2JTopApiKey) = True Then
                 L2JTopCheckBox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
@@ -197,7 +197,7 @@ Partial Public Class VoteCatcher
         Try
             Log("L2Votes Checking.")
             Dim Value As String = "0"
-            If Fetch("https://votes.tracker.example/?check=l2votes&api_key=" + L2VotesApiKey) = True Then
+            If Fetch(TrackerUrl + "?check=l2votes&api_key=" + L2VotesApiKey) = True Then
                 L2VotesCheckBox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
@@ -224,7 +224,7 @@ Partial Public Class VoteCatcher
             Log("GamesTop200 Checking.")
             Dim Value As String = "0"
             ' GamesTop200 sends its server URL setting as the api_key value.
-            If Fetch("https://votes.tracker.example/?check=gamestop200&api_key=" + GamesTop200ServerUrl) = True Then
+            If Fetch(TrackerUrl + "?check=gamestop200&api_key=" + GamesTop200ServerUrl) = True Then
                 GamesTop200Checkbox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
@@ -253,7 +253,7 @@ Partial Public Class VoteCatcher
         Try
             Log("Hotservers Checking.")
             Dim Value As String = "0"
-            If Fetch("https://votes.tracker.example/?check=hotservers&api_key=" + HotserversApiKey + "&server_id=" + HotserversServerId) = True Then
+            If Fetch(TrackerUrl + "?check=hotservers&api_key=" + HotserversApiKey + "&server_id=" + HotserversServerId) = True Then
                 HotServersCheckBox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
@@ -279,7 +279,7 @@ Partial Public Class VoteCatcher
             Log("PrivateServer Checking.")
             Dim Value As String = "0"
             ' PrivateServer sends its server URL setting as the api_key value.
-            If Fetch("https://votes.tracker.example/?check=privateserver&api_key=" + PrivateServerServerUrl) = True Then
+            If Fetch(TrackerUrl + "?check=privateserver&api_key=" + PrivateServerServerUrl) = True Then
                 PrivateServerCheckBox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
@@ -306,7 +306,7 @@ Partial Public Class VoteCatcher
             Log("GamingTop100 Checking.")
             Dim Value As String = "0"
             ' GamingTop100 sends its server URL setting as the api_key value.
-            If Fetch("https://votes.tracker.example/?check=gamingtop100&api_key=" + GamingTop100ServerUrl) = True Then
+            If Fetch(TrackerUrl + "?check=gamingtop100&api_key=" + GamingTop100ServerUrl) = True Then
                 GamingTop100CheckBox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")

@@ -5,6 +5,7 @@ Partial Public Class VoteCatcher
 #Region "Components"
     Private SectionList As String
     Private ServerType As String
+    Private TrackerUrl As String
 
     'hopzone
     ''' <summary>
