@@ -140,9 +140,10 @@ CurrentPoints=20
                         Context.Response.OutputStream.Write(Body, 0, Body.Length)
                         Context.Response.Close()
                     Loop
-                Catch ex As HttpListenerException
+                Catch ex As Exception
+                    ' Closing the listener ends GetContext.
                 End Try
-            End Sub)
+            End Sub) With {.IsBackground = True}
         Serving.Start()
         Try
             Dim Run As RunResult = RunProgram(String.Format(Ini, Url))
