@@ -10,9 +10,9 @@ Partial Public Class VoteCatcher
     Private Sub CheckHopzone()
         Try
             Log("Hopzone Checking.")
-            ' Starts at "0", so a failed fetch still writes 0 to the settings file and still ticks
-            ' the save box.
-            Dim Value As String = "0"
+            ' Starts at the saved count, so a failed fetch writes that count back unchanged and still
+            ' ticks the save box.
+            Dim Value As String = HopzoneCurrentVotes
             If Fetch(TrackerUrl + "?check=hopzone&api_key=" + HopzoneApiKey) = True Then
                 HopzoneCheckbox.Checked = True
                 ' Data is read only after Fetch returned True. The count is the text between the
@@ -53,7 +53,7 @@ Partial Public Class VoteCatcher
     Private Sub CheckItopz()
         Try
             Log("iTopZ Checking.")
-            Dim Value As String = "0"
+            Dim Value As String = ItopzCurrentVotes
             If Fetch(TrackerUrl + "?check=itopz&api_key=" + ItopzApiKey + "&server_id=" + ItopzServerId) = True Then
                 itopzCheckbox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
@@ -81,7 +81,7 @@ Partial Public Class VoteCatcher
     Private Sub CheckL2JBrasil()
         Try
             Log("L2JBrasil Checking.")
-            Dim Value As String = "0"
+            Dim Value As String = L2JBrasilCurrentVotes
             If Fetch(TrackerUrl + "?check=l2jbrasil&api_key=" + L2JBrasilApiKey) = True Then
                 l2jbrasilCheckbox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
@@ -111,7 +111,7 @@ Partial Public Class VoteCatcher
     Private Sub CheckL2Network()
         Try
             Log("L2Network Checking.")
-            Dim Value As String = "0"
+            Dim Value As String = L2NetworkCurrentVotes
             ' The URL is escaped before being placed in the query so its own "&", "=" or spaces
             ' cannot split the parameters. For example, "a b&c" becomes "a%20b%26c".
             Dim UrlEncodedString As String = Uri.EscapeDataString(L2NetworkServerUrl)
@@ -142,7 +142,7 @@ Partial Public Class VoteCatcher
     Private Sub CheckL2TopGameServer()
         Try
             Log("L2TopGameServer Checking.")
-            Dim Value As String = "0"
+            Dim Value As String = L2TopGameServerCurrentVotes
             If Fetch(TrackerUrl + "?check=l2topgameserver&api_key=" + L2TopGameServerApiKey) = True Then
                 L2TopGameServerCheckbox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
@@ -170,7 +170,7 @@ Partial Public Class VoteCatcher
     Private Sub CheckL2JTop()
         Try
             Log("L2JTop Checking.")
-            Dim Value As String = "0"
+            Dim Value As String = L2JTopCurrentVotes
             If Fetch(TrackerUrl + "?check=l2jtop&api_key=" + L2JTopApiKey) = True Then
                 L2JTopCheckBox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
@@ -196,7 +196,7 @@ Partial Public Class VoteCatcher
     Private Sub CheckL2Votes()
         Try
             Log("L2Votes Checking.")
-            Dim Value As String = "0"
+            Dim Value As String = L2VotesCurrentVotes
             If Fetch(TrackerUrl + "?check=l2votes&api_key=" + L2VotesApiKey) = True Then
                 L2VotesCheckBox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
@@ -222,7 +222,7 @@ Partial Public Class VoteCatcher
     Private Sub CheckGamesTop200()
         Try
             Log("GamesTop200 Checking.")
-            Dim Value As String = "0"
+            Dim Value As String = GamesTop200CurrentVotes
             ' GamesTop200 sends its server URL setting as the api_key value.
             If Fetch(TrackerUrl + "?check=gamestop200&api_key=" + GamesTop200ServerUrl) = True Then
                 GamesTop200Checkbox.Checked = True
@@ -252,7 +252,7 @@ Partial Public Class VoteCatcher
     Private Sub CheckHotservers()
         Try
             Log("Hotservers Checking.")
-            Dim Value As String = "0"
+            Dim Value As String = HotserversCurrentVotes
             If Fetch(TrackerUrl + "?check=hotservers&api_key=" + HotserversApiKey + "&server_id=" + HotserversServerId) = True Then
                 HotServersCheckBox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
@@ -277,7 +277,7 @@ Partial Public Class VoteCatcher
     Private Sub CheckPrivateServer()
         Try
             Log("PrivateServer Checking.")
-            Dim Value As String = "0"
+            Dim Value As String = PrivateServerCurrentVotes
             ' PrivateServer sends its server URL setting as the api_key value.
             If Fetch(TrackerUrl + "?check=privateserver&api_key=" + PrivateServerServerUrl) = True Then
                 PrivateServerCheckBox.Checked = True
@@ -304,7 +304,7 @@ Partial Public Class VoteCatcher
     Private Sub CheckGamingTop100()
         Try
             Log("GamingTop100 Checking.")
-            Dim Value As String = "0"
+            Dim Value As String = GamingTop100CurrentVotes
             ' GamingTop100 sends its server URL setting as the api_key value.
             If Fetch(TrackerUrl + "?check=gamingtop100&api_key=" + GamingTop100ServerUrl) = True Then
                 GamingTop100CheckBox.Checked = True

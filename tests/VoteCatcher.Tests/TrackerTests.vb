@@ -99,7 +99,7 @@ Note=kept
     End Sub
 
     <Fact>
-    Public Sub TrackerFailuresLeaveTheCountOrSaveZero()
+    Public Sub TrackerFailuresLeaveTheSavedCount()
         Dim Ini As String = "[VoteSystem]
 Enabled=1
 Debug=False
@@ -125,7 +125,7 @@ CurrentPoints=20
             Assert.Equal(String.Format(Ini, Votes.Url), Run.Ini)
         End Using
 
-        ' A page naming Cloudflare saves 0; a reply without ':' saves nothing.
+        ' A page naming Cloudflare or a reply without ':' leaves the saved count as it was.
         Dim Pages As New Dictionary(Of String, String) From {{"hopzone", "<title>Attention Required! | Cloudflare</title>"}, {"itopz", "no count here"}}
         Dim Server As New HttpListener()
         Dim Url As String = "http://127.0.0.1:" & FreePort() & "/"
@@ -148,7 +148,7 @@ CurrentPoints=20
         Try
             Dim Run As RunResult = RunProgram(String.Format(Ini, Url))
             Assert.True(Run.Ended)
-            Assert.Equal(String.Format(Ini, Url).Replace("CurrentPoints=10", "CurrentPoints=0"), Run.Ini)
+            Assert.Equal(String.Format(Ini, Url), Run.Ini)
         Finally
             Server.Close()
         End Try
