@@ -30,7 +30,7 @@ Partial Public Class VoteCatcher
         ' why ENABLED stays an Object for the comparison below.
         ENABLED = INI.GetString("VoteSystem", "Enabled", 0)
         DEBUG = INI.GetString("VoteSystem", "Debug", "False")
-        SectionList = INI.GetString("VoteSystem", "SectionList", "itopz")
+        SectionList = INI.GetString("VoteSystem", "SectionList", "iTopZ")
         ServerType = INI.GetString("VoteSystem", "ServerType", "VANGANTH")
         TrackerUrl = INI.GetString("VoteSystem", "TrackerUrl", "https://votes.tracker.example/")
         ' The server type label and the debug checkbox are set before the enabled check, so they
