@@ -27,7 +27,7 @@ Partial Public Class VoteCatcher
         INI = New FetchIni(File)
         Dim ENABLED As Object
         ' The default here is a number while the other keys default to text. That difference is
-        ' why ENABLED stays an Object for the comparison below.
+        ' why ENABLED stays an Object for the test below.
         ENABLED = INI.GetString("VoteSystem", "Enabled", 0)
         DEBUG = INI.GetString("VoteSystem", "Debug", "False")
         SectionList = INI.GetString("VoteSystem", "SectionList", "iTopZ")
@@ -43,11 +43,10 @@ Partial Public Class VoteCatcher
         End If
 
 
-        ' ENABLED is an Object, so this comparison is late-bound and converts the text to a number
-        ' at run time. "0" stops the program, as does a missing key, since the default is 0. Any
-        ' other number continues. Non-numeric text such as "False" makes the conversion throw
-        ' instead of stopping cleanly.
-        If ENABLED = 0 Then
+        ' ENABLED becomes a Boolean as the sites' Enabled flags do. "0" or "False" stops the program,
+        ' as does a missing key, since the default is 0. Any other number or "True" continues. Other
+        ' text makes the conversion throw instead of stopping cleanly.
+        If Not CBool(ENABLED) Then
             MsgBox("Vote system is disabled.")
             End
 

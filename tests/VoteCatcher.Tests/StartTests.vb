@@ -58,8 +58,10 @@ CheckInterval=13
 
     <Fact>
     Public Sub DisabledVoteSystemSaysSoAndLeavesVoteIniAlone()
-        Dim Ini As String = "[VoteSystem]
-Enabled=0
+        ' Enabled takes a number or True/False text, as the sites' Enabled keys do.
+        For Each Enabled As String In {"0", "False"}
+            Dim Ini As String = "[VoteSystem]
+Enabled=" & Enabled & "
 Debug=False
 SectionList=HopZone
 
@@ -68,10 +70,11 @@ Enabled=1
 ApiKey=hop-key
 CurrentPoints=5
 "
-        Dim Run As RunResult = RunProgram(Ini, AddressOf AnswerMessage)
+            Dim Run As RunResult = RunProgram(Ini, AddressOf AnswerMessage)
 
-        Assert.True(Run.Ended)
-        Assert.Equal(Ini, Run.Ini)
+            Assert.True(Run.Ended)
+            Assert.Equal(Ini, Run.Ini)
+        Next
     End Sub
 
     ''' <summary>
