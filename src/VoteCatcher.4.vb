@@ -130,7 +130,6 @@ Partial Public Class VoteCatcher
             Else
                 Log("L2Network encountered an error!", True)
             End If
-            ' As in every Check method, a failed fetch writes 0 here.
             INI.WriteInteger("L2Network", "CurrentPoints", Value)
             SaveL2NetworkCheckbox.Checked = True
             Log("L2Network Finish.")
