@@ -23,7 +23,7 @@ Partial Public Class VoteCatcher
         InitializeComponent()
     End Sub
 
-    Private Sub VoteCatcher_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Shown
+    Private Sub VoteCatcher_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Shown
         ProgressBar1.Maximum = MaxProgress
         Wait(2000)
         Log("Loading configs...", False)
