@@ -27,8 +27,8 @@ Partial Public Class VoteCatcher
                 ' received. A four-plus character value that is not numeric makes FormatNumber
                 ' throw into the Catch.
                 If Value.Length > 3 Then
-                    NewHopzoneVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False).ToString()
-                    Log("Hopzone Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False).ToString())
+                    NewHopzoneVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False)
+                    Log("Hopzone Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False))
                 Else
                     NewHopzoneVotes.Text = Value
                     Log("Hopzone Loading votes: " + Value)
@@ -59,8 +59,8 @@ Partial Public Class VoteCatcher
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
                 If Value.Length > 3 Then
-                    Log("iTopZ Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False).ToString())
-                    NewItopzVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False).ToString()
+                    Log("iTopZ Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False))
+                    NewItopzVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False)
                 Else
                     Log("iTopZ Loading votes: " + Value)
                     NewItopzVotes.Text = Value
@@ -87,8 +87,8 @@ Partial Public Class VoteCatcher
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
                 If Value.Length > 3 Then
-                    NewL2JBrasilVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False).ToString()
-                    Log("L2JBrasil Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False).ToString())
+                    NewL2JBrasilVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False)
+                    Log("L2JBrasil Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False))
                 Else
                     NewL2JBrasilVotes.Text = Value
                     Log("L2JBrasil Loading votes: " + Value)
@@ -115,14 +115,14 @@ Partial Public Class VoteCatcher
             ' The URL is escaped before being placed in the query so its own "&", "=" or spaces
             ' cannot split the parameters. For example, "a b&c" becomes "a%20b%26c".
             Dim UrlEncodedString As String = Uri.EscapeDataString(L2NetworkServerUrl)
-            Dim L2NetworkCheckUrl = TrackerUrl + "?check=l2network&api_key=" + UrlEncodedString.ToString
+            Dim L2NetworkCheckUrl = TrackerUrl + "?check=l2network&api_key=" + UrlEncodedString
             If Fetch(L2NetworkCheckUrl) = True Then
                 L2NetworkCheckbox.Checked = True
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
                 If Value.Length > 3 Then
-                    NewL2NetworkVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False).ToString()
-                    Log("L2Network Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False).ToString())
+                    NewL2NetworkVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False)
+                    Log("L2Network Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False))
                 Else
                     NewL2NetworkVotes.Text = Value
                     Log("L2Network Loading votes: " + Value)
@@ -147,8 +147,8 @@ Partial Public Class VoteCatcher
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
                 If Value.Length > 3 Then
-                    NewL2TopGameServerVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False).ToString()
-                    Log("L2TopGameServer Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False).ToString())
+                    NewL2TopGameServerVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False)
+                    Log("L2TopGameServer Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False))
                 Else
                     NewL2TopGameServerVotes.Text = Value
                     Log("L2TopGameServer Loading votes: " + Value)
@@ -175,8 +175,8 @@ Partial Public Class VoteCatcher
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
                 If Value.Length > 3 Then
-                    NewL2JTopVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False).ToString()
-                    Log("L2JTop Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False).ToString())
+                    NewL2JTopVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False)
+                    Log("L2JTop Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False))
                 Else
                     NewL2JTopVotes.Text = Value
                     Log("L2JTop Loading votes: " + Value)
@@ -201,8 +201,8 @@ Partial Public Class VoteCatcher
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
                 If Value.Length > 3 Then
-                    NewL2VotesVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False).ToString()
-                    Log("L2Votes Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False).ToString())
+                    NewL2VotesVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False)
+                    Log("L2Votes Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False))
                 Else
                     NewL2VotesVotes.Text = Value
                     Log("L2Votes Loading votes: " + Value)
@@ -228,8 +228,8 @@ Partial Public Class VoteCatcher
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
                 If Value.Length > 3 Then
-                    NewGamesTop200Votes.Text = FormatNumber(Value, 0, TriState.False, TriState.False).ToString()
-                    Log("GamesTop200 Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False).ToString())
+                    NewGamesTop200Votes.Text = FormatNumber(Value, 0, TriState.False, TriState.False)
+                    Log("GamesTop200 Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False))
                 Else
                     NewGamesTop200Votes.Text = Value
                     Log("GamesTop200 Loading votes: " + Value)
@@ -257,8 +257,8 @@ Partial Public Class VoteCatcher
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
                 If Value.Length > 3 Then
-                    NewHotServersVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False).ToString()
-                    Log("Hotservers Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False).ToString())
+                    NewHotServersVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False)
+                    Log("Hotservers Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False))
                 Else
                     NewHotServersVotes.Text = Value
                     Log("Hotservers Loading votes: " + Value)
@@ -283,8 +283,8 @@ Partial Public Class VoteCatcher
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
                 If Value.Length > 3 Then
-                    NewPrivateServerVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False).ToString()
-                    Log("PrivateServer Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False).ToString())
+                    NewPrivateServerVotes.Text = FormatNumber(Value, 0, TriState.False, TriState.False)
+                    Log("PrivateServer Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False))
                 Else
                     NewPrivateServerVotes.Text = Value
                     Log("PrivateServer Loading votes: " + Value)
@@ -310,8 +310,8 @@ Partial Public Class VoteCatcher
                 Dim ReceivedVotes() As String = Split(Encoding.UTF8.GetString(Data.ToArray), ":")
                 Value = ReceivedVotes.GetValue(1).Replace("}", "")
                 If Value.Length > 3 Then
-                    NewGamingTop100Votes.Text = FormatNumber(Value, 0, TriState.False, TriState.False).ToString()
-                    Log("GamingTop100 Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False).ToString())
+                    NewGamingTop100Votes.Text = FormatNumber(Value, 0, TriState.False, TriState.False)
+                    Log("GamingTop100 Loading votes: " + FormatNumber(Value, 0, TriState.False, TriState.False))
                 Else
                     NewGamingTop100Votes.Text = Value
                     Log("GamingTop100 Loading votes: " + Value)

@@ -150,7 +150,7 @@ Partial Public Class VoteCatcher
         ' This setting is process-wide and applies to every later request, not just this one.
         ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12 Or SecurityProtocolType.Tls11
         Dim client As New WebClient
-        Dim Source As String = client.DownloadString(Url & "")
+        Dim Source As String = client.DownloadString(Url)
         If Source.Length > 0 Then
             Run = True
         End If
@@ -179,8 +179,7 @@ Partial Public Class VoteCatcher
             Loop
             resp.Close()
             rs.Close()
-            ' Same as Run And Started.
-            Run = If(Run = True And Started = True, True, False)
+            Run = Run And Started
             Return Run
         End If
     End Function

@@ -87,7 +87,7 @@ Partial Public Class VoteCatcher
             ItopzRequiredPoints = INI.GetString("iTopZ", "RequiredPoints", "0")
             ItopzCheckInterval = INI.GetString("iTopZ", "CheckInterval", "0")
             If ItopzCurrentVotes.Length > 3 Then
-                ItopzVotes.Text = FormatNumber(ItopzCurrentVotes, 0).ToString
+                ItopzVotes.Text = FormatNumber(ItopzCurrentVotes, 0)
             Else
                 ItopzVotes.Text = ItopzCurrentVotes
             End If
@@ -106,7 +106,7 @@ Partial Public Class VoteCatcher
             L2JBrasilRequiredPoints = INI.GetString("L2JBrasil", "RequiredPoints", "0")
             L2JBrasilCheckInterval = INI.GetString("L2JBrasil", "CheckInterval", "0")
             If L2JBrasilCurrentVotes.Length > 3 Then
-                L2JBrasilVotes.Text = FormatNumber(L2JBrasilCurrentVotes, 0).ToString
+                L2JBrasilVotes.Text = FormatNumber(L2JBrasilCurrentVotes, 0)
             Else
                 L2JBrasilVotes.Text = L2JBrasilCurrentVotes
             End If
@@ -122,7 +122,7 @@ Partial Public Class VoteCatcher
             L2NetworkRequiredPoints = INI.GetString("L2Network", "RequiredPoints", "0")
             L2NetworkCheckInterval = INI.GetString("L2Network", "CheckInterval", "0")
             If L2NetworkCurrentVotes.Length > 3 Then
-                L2NetworkVotes.Text = FormatNumber(L2NetworkCurrentVotes, 0).ToString
+                L2NetworkVotes.Text = FormatNumber(L2NetworkCurrentVotes, 0)
             Else
                 L2NetworkVotes.Text = L2NetworkCurrentVotes
             End If
@@ -139,7 +139,7 @@ Partial Public Class VoteCatcher
             L2TopGameServerRequiredPoints = INI.GetString("L2TopGameServer", "RequiredPoints", "0")
             L2TopGameServerCheckInterval = INI.GetString("L2TopGameServer", "CheckInterval", "0")
             If L2TopGameServerCurrentVotes.Length > 3 Then
-                L2TopGameServerVotes.Text = FormatNumber(L2TopGameServerCurrentVotes, 0).ToString
+                L2TopGameServerVotes.Text = FormatNumber(L2TopGameServerCurrentVotes, 0)
             Else
                 L2TopGameServerVotes.Text = L2TopGameServerCurrentVotes
             End If
@@ -155,7 +155,7 @@ Partial Public Class VoteCatcher
             L2JTopRequiredPoints = INI.GetString("L2JTop", "RequiredPoints", "0")
             L2JTopCheckInterval = INI.GetString("L2JTop", "CheckInterval", "0")
             If L2JTopCurrentVotes.Length > 3 Then
-                L2JTopVotes.Text = FormatNumber(L2JTopCurrentVotes, 0).ToString
+                L2JTopVotes.Text = FormatNumber(L2JTopCurrentVotes, 0)
             Else
                 L2JTopVotes.Text = L2JTopCurrentVotes
             End If
@@ -172,7 +172,7 @@ Partial Public Class VoteCatcher
             L2VotesRequiredPoints = INI.GetString("L2Votes", "RequiredPoints", "0")
             L2VotesCheckInterval = INI.GetString("L2Votes", "CheckInterval", "0")
             If L2VotesCurrentVotes.Length > 3 Then
-                L2VotesVotes.Text = FormatNumber(L2VotesCurrentVotes, 0).ToString
+                L2VotesVotes.Text = FormatNumber(L2VotesCurrentVotes, 0)
             Else
                 L2VotesVotes.Text = L2VotesCurrentVotes
             End If
@@ -188,7 +188,7 @@ Partial Public Class VoteCatcher
             GamesTop200RequiredPoints = INI.GetString("GamesTop200", "RequiredPoints", "0")
             GamesTop200CheckInterval = INI.GetString("GamesTop200", "CheckInterval", "0")
             If GamesTop200CurrentVotes.Length > 3 Then
-                GamesTop200Votes.Text = FormatNumber(GamesTop200CurrentVotes, 0).ToString
+                GamesTop200Votes.Text = FormatNumber(GamesTop200CurrentVotes, 0)
             Else
                 GamesTop200Votes.Text = GamesTop200CurrentVotes
             End If
@@ -205,7 +205,7 @@ Partial Public Class VoteCatcher
             HotserversRequiredPoints = INI.GetString("HotServers", "RequiredPoints", "0")
             HotserversCheckInterval = INI.GetString("HotServers", "CheckInterval", "0")
             If HotserversCurrentVotes.Length > 3 Then
-                HotServersVotes.Text = FormatNumber(HotserversCurrentVotes, 0).ToString
+                HotServersVotes.Text = FormatNumber(HotserversCurrentVotes, 0)
             Else
                 HotServersVotes.Text = HotserversCurrentVotes
             End If
@@ -221,7 +221,7 @@ Partial Public Class VoteCatcher
             PrivateServerRequiredPoints = INI.GetString("PrivateServer", "RequiredPoints", "0")
             PrivateServerCheckInterval = INI.GetString("PrivateServer", "CheckInterval", "0")
             If PrivateServerCurrentVotes.Length > 3 Then
-                PrivateServerVotes.Text = FormatNumber(PrivateServerCurrentVotes, 0).ToString
+                PrivateServerVotes.Text = FormatNumber(PrivateServerCurrentVotes, 0)
             Else
                 PrivateServerVotes.Text = PrivateServerCurrentVotes
             End If
@@ -237,7 +237,7 @@ Partial Public Class VoteCatcher
             GamingTop100RequiredPoints = INI.GetString("GamingTop100", "RequiredPoints", "0")
             GamingTop100CheckInterval = INI.GetString("GamingTop100", "CheckInterval", "0")
             If GamingTop100CurrentVotes.Length > 3 Then
-                GamingTop100Votes.Text = FormatNumber(GamingTop100CurrentVotes, 0).ToString
+                GamingTop100Votes.Text = FormatNumber(GamingTop100CurrentVotes, 0)
             Else
                 GamingTop100Votes.Text = GamingTop100CurrentVotes
             End If
